@@ -27,13 +27,13 @@ Public Class frmMain
     End Sub
 
     Private Sub tmrMain_Tick(sender As Object, e As EventArgs) Handles tmrMain.Tick
-        ' The timer fires every 30 s. When the date changes, this shows today's month and moves
-        ' the highlight; otherwise it redraws the chosen month.
+        ' The timer fires every 30 s. When the date changes, today's month becomes the chosen
+        ' month and the highlight moves; otherwise it redraws the chosen month.
         If (LastTimeDay <> Today) Then
-            Call DispDays(Today)
-        Else
-            Call DispDays(New Date(intDsgYear, intDsgMonth, 1))
+            intDsgYear = Year(Today)
+            intDsgMonth = Month(Today)
         End If
+        Call DispDays(New Date(intDsgYear, intDsgMonth, 1))
         LastTimeDay = Today
     End Sub
 

@@ -1,0 +1,34 @@
+Imports System.Reflection
+
+''' <summary>
+''' Reaches the forms as the program joins them: raises a control's own events, so the
+''' handlers wired with Handles run, and reads the members that the forms keep to themselves.
+''' </summary>
+Module Ui
+    Private Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
+
+    Sub Raise(Target As Object, EventName As String, e As EventArgs)
+        Target.GetType().GetMethod("On" & EventName, Flags).Invoke(Target, {e})
+        Application.DoEvents()
+    End Sub
+
+    Function Member(Target As Object, Name As String) As Object
+        Dim T As Type = If(TypeOf Target Is Type, DirectCast(Target, Type), Target.GetType())
+        Dim Obj As Object = If(TypeOf Target Is Type, Nothing, Target)
+        Dim Prop As PropertyInfo = T.GetProperty(Name, Flags)
+        If Prop IsNot Nothing Then Return Prop.GetValue(Obj)
+        Return T.GetField(Name, Flags).GetValue(Obj)
+    End Function
+
+    Sub SetMember(Target As Object, Name As String, Value As Object)
+        Target.GetType().GetField(Name, Flags).SetValue(Target, Value)
+    End Sub
+
+    Function Find(Of T As Control)(Parent As Control, Name As String) As T
+        Return DirectCast(Parent.Controls.Find(Name, True)(0), T)
+    End Function
+
+    Function Click(Button As MouseButtons, Optional X As Integer = 1, Optional Y As Integer = 1) As MouseEventArgs
+        Return New MouseEventArgs(Button, 1, X, Y, 0)
+    End Function
+End Module
