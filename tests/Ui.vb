@@ -31,4 +31,33 @@ Module Ui
     Function Click(Button As MouseButtons, Optional X As Integer = 1, Optional Y As Integer = 1) As MouseEventArgs
         Return New MouseEventArgs(Button, 1, X, Y, 0)
     End Function
+
+    ''' <summary>
+    ''' Runs Body and answers each modal window it opens, in turn, with the next of Answers; a
+    ''' window with no answer left is closed, so no test waits on a dialog.
+    ''' </summary>
+    Sub Answering(Body As Action, ParamArray Answers() As Action(Of Form))
+        Dim Pending As New Queue(Of Action(Of Form))(Answers)
+        Dim LastTop As Form = Nothing
+        Using Tmr As New Timer With {.Interval = 50}
+            AddHandler Tmr.Tick,
+                Sub()
+                    Dim Top As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                    If Top Is LastTop Then Return
+                    LastTop = Top
+                    If Top Is Nothing Then Return
+                    ' Answered after the tick returns, so the timer goes on under the answer's own dialogs.
+                    Dim Answer As Action(Of Form) = If(Pending.Count > 0, Pending.Dequeue(), Sub(f) f.Close())
+                    Top.BeginInvoke(Answer, Top)
+                End Sub
+            Tmr.Start()
+            Body()
+        End Using
+        Assert.Empty(Pending)
+    End Sub
+
+    ''' <summary>The text of a message box, as Mono's MessageBox keeps it.</summary>
+    Function MessageText(Box As Form) As String
+        Return CStr(Member(Box, "msgbox_text"))
+    End Function
 End Module

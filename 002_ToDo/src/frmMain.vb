@@ -409,8 +409,9 @@ Public Class frmMain
                 (AFlag And AlarmIndex.Alarm_1_Adv) <> AlarmIndex.Alarm_1_Adv AndAlso _
                 DateUtil.DateEqual(row("FromD"), Today()) Then
                 Call ShowAlarm(AlarmIndex.Alarm_1_Adv, row)
-                ' The fired bit is ORed into the AlarmFlag value read at the start of this row.
-                row("AlarmFlag") = AFlag Or AlarmIndex.Alarm_1_Adv
+                ' The fired bit is ORed into the row's current AlarmFlag, so bits fired earlier in
+                ' this tick are kept.
+                row("AlarmFlag") = row("AlarmFlag") Or AlarmIndex.Alarm_1_Adv
                 Flag = True
             End If
             'Alarm_2_DT	開始日時
@@ -418,7 +419,7 @@ Public Class frmMain
                 (AFlag And AlarmIndex.Alarm_2_DT) <> AlarmIndex.Alarm_2_DT AndAlso _
                  DateUtil.DTEqual(row("FromD"), row("FromT"), Now()) Then
                 Call ShowAlarm(AlarmIndex.Alarm_2_DT, row)
-                row("AlarmFlag") = AFlag Or AlarmIndex.Alarm_2_DT
+                row("AlarmFlag") = row("AlarmFlag") Or AlarmIndex.Alarm_2_DT
                 Flag = True
             End If
             'Alarm_4_Adv 終了日n日前
@@ -426,7 +427,7 @@ Public Class frmMain
                 (AFlag And AlarmIndex.Alarm_4_Adv) <> AlarmIndex.Alarm_4_Adv AndAlso _
                 DateUtil.DateEqual(row("ToD"), Today()) Then
                 Call ShowAlarm(AlarmIndex.Alarm_4_Adv, row)
-                row("AlarmFlag") = AFlag Or AlarmIndex.Alarm_4_Adv
+                row("AlarmFlag") = row("AlarmFlag") Or AlarmIndex.Alarm_4_Adv
                 Flag = True
             End If
             'Alarm_8_DT    終了日時
@@ -434,7 +435,7 @@ Public Class frmMain
                 (AFlag And AlarmIndex.Alarm_8_DT) <> AlarmIndex.Alarm_8_DT AndAlso _
                 DateUtil.DTEqual(row("ToD"), row("ToT"), Now()) Then
                 Call ShowAlarm(AlarmIndex.Alarm_8_DT, row)
-                row("AlarmFlag") = AFlag Or AlarmIndex.Alarm_8_DT
+                row("AlarmFlag") = row("AlarmFlag") Or AlarmIndex.Alarm_8_DT
                 Flag = True
             End If
         Next
