@@ -14,7 +14,7 @@ Public Class ToDoTests
 
     Public Sub New()
         Directory.CreateDirectory(Path.Combine(Work, "Data"))
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "ToDo.xml"), Path.Combine(Work, "Data", "ToDo.xml"))
+        File.Copy(Path.Combine(ExeFolder, "Data", "ToDo.xml"), Path.Combine(Work, "Data", "ToDo.xml"))
         Directory.SetCurrentDirectory(Work)
     End Sub
 
@@ -338,6 +338,138 @@ Public Class ToDoTests
         Settings.Reload()
         Using g As frmMain = Started()
             Assert.Equal(Moved, g.Location)
+        End Using
+    End Sub
+
+    ''' <summary>ToDo.exe's folder, where the build puts ToDo.chm and Sound/Alarm.wav.</summary>
+    Private Shared ReadOnly ExeFolder As String = AppDomain.CurrentDomain.BaseDirectory
+
+    ''' <summary>What Body writes through clsLog, read back from the log file.</summary>
+    Private Shared Function LoggedBy(Body As Action) As String
+        Dim Log As Logging.Log = Member(GetType(frmMain).Assembly.GetType("ToDo.Common"), "clsLog")
+        Dim LogFile As String = Log.DefaultFileLogWriter.FullLogFileName
+        Dim Before As Long = If(File.Exists(LogFile), New FileInfo(LogFile).Length, 0)
+        Body()
+        Log.DefaultFileLogWriter.Flush()
+        Using Stream As New FileStream(LogFile, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+            Stream.Seek(Before, SeekOrigin.Begin)
+            Return New StreamReader(Stream).ReadToEnd()
+        End Using
+    End Function
+
+    ''' <summary>Clicks Button and returns the message box it opens, with what was logged.</summary>
+    Private Shared Function Failure(Button As Control) As String()
+        Dim Message As String = Nothing
+        Dim Logged As String = LoggedBy(Sub() Answering(Sub() Raise(Button, "Click", EventArgs.Empty),
+                                                         Sub(Box)
+                                                             Message = MessageText(Box)
+                                                             Box.Close()
+                                                         End Sub))
+        Return {Message, Logged}
+    End Function
+
+    <Fact>
+    Public Sub HelpAndTheNoticesOpenButtonsShowTheirErrorAndLogIt()
+        File.Copy(Path.Combine(ExeFolder, "ToDo.chm"), "ToDo.chm")
+        Assert.Equal("ITSF", Text.Encoding.ASCII.GetString(File.ReadAllBytes("ToDo.chm"), 0, 4))
+        Dim Table As DataTable = Stored()
+        Dim Task As DataRow = AddTask(Table, 1, "開く用事", Today, Alarm:=4)
+        Task("File") = Path.GetFullPath("ToDo.chm")
+        Task("URL") = "https://example.com/"
+        Store(Table)
+        Using f As frmMain = Started()
+            Tick(f)
+            Dim Notice As frmAlarm = Application.OpenForms.OfType(Of frmAlarm).Single()
+            For Each Check In {({Find(Of Label)(f, "lblHelp"), "ヘルプファイルを開けませんでした"}),
+                               ({Find(Of Button)(Notice, "btnOpenFile"), "ファイルを開くことができませんでした"}),
+                               ({Find(Of Button)(Notice, "btnOpenURL"), "URLを開くことができませんでした"})}
+                Dim Result As String() = Failure(Check(0))
+                Assert.StartsWith(Check(1) & vbCrLf, Result(0))
+                Assert.Contains(vbTab & "Error" & vbTab, Result(1))
+                Assert.Contains(Result(0).Substring(Check(1).Length + 2), Result(1))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AMissingAlarmSoundFallsBackToSoundAlarmWav()
+        Directory.CreateDirectory("Sound")
+        File.Copy(Path.Combine(ExeFolder, "Sound", "Alarm.wav"), Path.Combine("Sound", "Alarm.wav"))
+        Dim Table As DataTable = Stored()
+        AddTask(Table, 1, "鳴る用事", Today, Alarm:=4).Item("AlarmFile") = Path.GetFullPath("ない音.wav")
+        Store(Table)
+        Using f As frmMain = Started()
+            Assert.Equal("", LoggedBy(Sub() Tick(f)))
+            Assert.Single(Application.OpenForms.OfType(Of frmAlarm))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnErrorReachesTheLogFileWhileToDoRuns()
+        Dim Table As DataTable = Stored()
+        AddTask(Table, 1, "鳴らない用事", Today, Alarm:=4).Item("AlarmFile") = Path.GetFullPath("ない音.wav")
+        Store(Table)
+        Dim LogFolder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "ToDo")
+        Dim Expected As String = Path.Combine(Work, "Sound", "Alarm.wav")
+        Using ToDoExe As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(ExeFolder, "ToDo.exe") & """") With {.UseShellExecute = False, .WorkingDirectory = Work})
+            Try
+                Dim Found As Boolean = False
+                For Wait As Integer = 1 To 60
+                    Threading.Thread.Sleep(500)
+                    Found = Directory.Exists(LogFolder) AndAlso Directory.GetFiles(LogFolder, "ToDo.log", SearchOption.AllDirectories).Any(
+                        Function(Log) ReadShared(Log).Contains(Expected))
+                    If Found Then Exit For
+                Next
+                Assert.True(Found, "no log entry for " & Expected)
+            Finally
+                ToDoExe.Kill()
+            End Try
+        End Using
+    End Sub
+
+    Private Shared Function ReadShared(FileName As String) As String
+        Using Reader As New StreamReader(New FileStream(FileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+            Return Reader.ReadToEnd()
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub EditDialogColourBrowseClearAndPlay()
+        Directory.CreateDirectory("Sound")
+        File.Copy(Path.Combine(ExeFolder, "Sound", "Alarm.wav"), Path.Combine("Sound", "Alarm.wav"))
+        Using Edit As New frmEdit
+            Edit.Show()
+            Answering(Sub() Raise(Find(Of Label)(Edit, "lblCategoryColor"), "DoubleClick", EventArgs.Empty),
+                      Sub(Dialog)
+                          DirectCast(Member(Dialog, "owner"), ColorDialog).Color = Color.FromArgb(255, 128, 0)
+                          Dialog.DialogResult = DialogResult.OK
+                      End Sub)
+            Assert.Equal("#FF8000", Find(Of Label)(Edit, "lblColorValue").Text)
+            Assert.Equal(Color.FromArgb(255, 128, 0), Find(Of Label)(Edit, "lblCategoryColor").BackColor)
+            ' Each browser opens where the code says; a name typed there is taken from that folder.
+            Dim Choose As Action(Of Form) =
+                Sub(Dialog)
+                    Dim Browser As FileDialog = Member(Dialog, "owner")
+                    If Browser.FileName = "" Then Member(Browser, "fileNameComboBox").Text = "Alarm.wav"
+                    DirectCast(Member(Browser, "openSaveButton"), Button).PerformClick()
+                End Sub
+            Dim AlarmFile As TextBox = Find(Of TextBox)(Edit, "txtAlarmFile")
+            Answering(Sub() Raise(Find(Of Button)(Edit, "btnBrowseAlarm"), "Click", EventArgs.Empty), Choose)
+            ' The path keeps the code's backslash before Sound, which MONO_IOMAP reads as a separator.
+            Assert.Equal(Path.GetFullPath(Path.Combine("Sound", "Alarm.wav")), AlarmFile.Text.Replace("\", "/"))
+            Dim FileName As TextBox = Find(Of TextBox)(Edit, "txtFileName")
+            FileName.Text = Path.GetFullPath(Path.Combine("Data", "ToDo.xml"))
+            Answering(Sub() Raise(Find(Of Button)(Edit, "btnBrowseFile"), "Click", EventArgs.Empty), Choose)
+            Assert.Equal(Path.GetFullPath(Path.Combine("Data", "ToDo.xml")), FileName.Text)
+            Raise(Find(Of Button)(Edit, "btnClearFile"), "Click", EventArgs.Empty)
+            Assert.Equal("", FileName.Text)
+            Dim Browse As Button = Find(Of Button)(Edit, "btnBrowseAlarm")
+            Raise(Find(Of Button)(Edit, "btnPlay"), "Click", EventArgs.Empty)
+            Assert.False(Browse.Enabled)
+            Raise(Find(Of Button)(Edit, "btnPlay"), "Click", EventArgs.Empty)
+            Assert.True(Browse.Enabled)
+            Raise(Find(Of Button)(Edit, "btnClearAlarmFile"), "Click", EventArgs.Empty)
+            Assert.Equal("", AlarmFile.Text)
         End Using
     End Sub
 End Class

@@ -17,6 +17,9 @@ Module Ui
         Dim Obj As Object = If(TypeOf Target Is Type, Nothing, Target)
         Dim Prop As PropertyInfo = T.GetProperty(Name, Flags)
         If Prop IsNot Nothing Then Return Prop.GetValue(Obj)
+        Do While T.GetField(Name, Flags) Is Nothing
+            T = T.BaseType
+        Loop
         Return T.GetField(Name, Flags).GetValue(Obj)
     End Function
 
@@ -33,26 +36,42 @@ Module Ui
     End Function
 
     ''' <summary>
-    ''' Runs Body and answers each modal window it opens, in turn, with the next of Answers; a
-    ''' window with no answer left is closed, so no test waits on a dialog.
+    ''' Runs Body and answers each modal window it opens, in turn, with the next of Answers. A
+    ''' window with no answer left, one that an answer fails on and one left open for five
+    ''' seconds are closed, so no test waits on a dialog.
     ''' </summary>
     Sub Answering(Body As Action, ParamArray Answers() As Action(Of Form))
         Dim Pending As New Queue(Of Action(Of Form))(Answers)
         Dim LastTop As Form = Nothing
+        Dim Ticks As Integer = 0
+        Dim Failed As Exception = Nothing
         Using Tmr As New Timer With {.Interval = 50}
             AddHandler Tmr.Tick,
                 Sub()
                     Dim Top As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
-                    If Top Is LastTop Then Return
+                    Ticks += 1
+                    If Top Is LastTop Then
+                        If Top IsNot Nothing AndAlso Ticks = 100 Then Top.Close()
+                        Return
+                    End If
                     LastTop = Top
+                    Ticks = 0
                     If Top Is Nothing Then Return
-                    ' Answered after the tick returns, so the timer goes on under the answer's own dialogs.
                     Dim Answer As Action(Of Form) = If(Pending.Count > 0, Pending.Dequeue(), Sub(f) f.Close())
-                    Top.BeginInvoke(Answer, Top)
+                    ' Answered after the tick returns, so the timer goes on under the answer's own dialogs.
+                    Top.BeginInvoke(Sub()
+                                        Try
+                                            Answer(Top)
+                                        Catch ex As Exception
+                                            Failed = ex
+                                            Top.Close()
+                                        End Try
+                                    End Sub)
                 End Sub
             Tmr.Start()
             Body()
         End Using
+        If Failed IsNot Nothing Then Throw Failed
         Assert.Empty(Pending)
     End Sub
 

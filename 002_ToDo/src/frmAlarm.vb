@@ -44,15 +44,18 @@ Public Class frmAlarm
         btnOpenURL.Enabled = Not PRP_Row("URL").ToString.Trim.Equals(String.Empty)
 
         ' A blank AlarmFile plays nothing; Sound\Alarm.wav, resolved against the current
-        ' directory, plays only when the task's own sound throws.
+        ' directory, plays only when the task's own sound throws. Load reads the file here, so a
+        ' missing sound throws also where Play reads it later on a thread of its own (Mono).
         If Not PRP_Row("AlarmFile").ToString.Trim.Equals(String.Empty) Then
             Try
                 Using snd As New Media.SoundPlayer(PRP_Row("AlarmFile").ToString)
+                    snd.Load()
                     snd.Play()
                 End Using
             Catch ex As Exception
                 Try
-                    Using snd As New Media.SoundPlayer("Sound\Alarm.wav")
+                    Using snd As New Media.SoundPlayer(Path.GetFullPath("Sound\Alarm.wav"))
+                        snd.Load()
                         snd.Play()
                     End Using
                 Catch ex2 As Exception
