@@ -21,13 +21,6 @@ Public Class CalendarTests
         File.Delete(CsvPath)
     End Sub
 
-    Private Shared Function Started() As frmMain
-        Dim f As New frmMain
-        f.Show()
-        Application.DoEvents()
-        Return f
-    End Function
-
     Private Shared Function DayLabel(f As frmMain, Day As Integer) As Label
         For Each lbl As Label In f.Controls.Find("TableLayoutPanel1", False)(0).Controls
             If lbl.Name.StartsWith("lblDay") AndAlso lbl.Text = Day.ToString Then Return lbl
@@ -45,7 +38,7 @@ Public Class CalendarTests
     Public Sub StartShowsThisMonthWithTodayWeekendsAndHolidays()
         Dim HolidayDay As Integer = If(Today.Day = 1, 2, 1)
         WriteHolidays(Today.Year & "," & Today.Month & "," & HolidayDay & ",テストの日")
-        Using f As frmMain = Started()
+        Using f As frmMain = Started(Of frmMain)()
             Assert.Equal(Today.Year & "年", Find(Of Label)(f, "lblYear").Text)
             Assert.Equal(Today.Month & "月", Find(Of Label)(f, "lblMonth").Text)
             Dim Tip As ToolTip = Member(f, "tipMain")
@@ -69,7 +62,7 @@ Public Class CalendarTests
 
     <Fact>
     Public Sub YearLabelLeftClickIsNextYearRightClickPrevious()
-        Using f As frmMain = Started()
+        Using f As frmMain = Started(Of frmMain)()
             Dim lblYear As Label = Find(Of Label)(f, "lblYear")
             Raise(lblYear, "MouseClick", Click(MouseButtons.Left))
             Assert.Equal(Today.Year + 1 & "年", lblYear.Text)
@@ -82,7 +75,7 @@ Public Class CalendarTests
 
     <Fact>
     Public Sub MonthLabelRollsTheYearOverBothWays()
-        Using f As frmMain = Started()
+        Using f As frmMain = Started(Of frmMain)()
             Dim lblMonth As Label = Find(Of Label)(f, "lblMonth")
             ShowMonth(f, 12)
             Raise(lblMonth, "MouseClick", Click(MouseButtons.Left))
@@ -97,14 +90,14 @@ Public Class CalendarTests
     <Fact>
     Public Sub HolidaysAreReadUpToABadRowAndAMissingFileLeavesTheCalendar()
         WriteHolidays("0,1,1,元日", "x,1,2,壊れた行", "0,1,3,読まれない日")
-        Using f As frmMain = Started()
+        Using f As frmMain = Started(Of frmMain)()
             ShowMonth(f, 1)
             Dim Tip As ToolTip = Member(f, "tipMain")
             Assert.Equal("元日", Tip.GetToolTip(DayLabel(f, 1)))
             Assert.Equal(String.Empty, Tip.GetToolTip(DayLabel(f, 3)))
         End Using
         File.Delete(CsvPath)
-        Using f As frmMain = Started()
+        Using f As frmMain = Started(Of frmMain)()
             Assert.NotNull(DayLabel(f, 28))
             Assert.Equal(0, DirectCast(Member(f, "tblHoliday"), DataTable).Rows.Count)
         End Using
@@ -112,8 +105,8 @@ Public Class CalendarTests
 
     <Fact>
     Public Sub ShippedHolidaysHoldEveryYearAndDatedRowsWithoutADayTwice()
-        File.Copy("Holidays.csv", CsvPath, True)
-        Using f As frmMain = Started()
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Holidays.csv"), CsvPath, True)
+        Using f As frmMain = Started(Of frmMain)()
             Assert.Equal(File.ReadAllLines(CsvPath).Length, DirectCast(Member(f, "tblHoliday"), DataTable).Rows.Count)
             Dim Tip As ToolTip = Member(f, "tipMain")
             Dim lblYear As Label = Find(Of Label)(f, "lblYear")
@@ -136,7 +129,7 @@ Public Class CalendarTests
 
     <Fact>
     Public Sub DragByTheHandleMovesTheWindowUntilRelease()
-        Using f As frmMain = Started()
+        Using f As frmMain = Started(Of frmMain)()
             Dim Handle As Label = Find(Of Label)(f, "lblDragHandle")
             Raise(Handle, "MouseDown", Click(MouseButtons.Left, 5, 6))
             Cursor.Position = New Point(400, 300)
@@ -153,7 +146,7 @@ Public Class CalendarTests
     Public Sub RightClickOnAWeekdayHeaderClosesAndTheNextStartIsWhereItWas()
         Dim Settings As Configuration.ApplicationSettingsBase =
             Member(GetType(frmMain).Assembly.GetType("Calendar.My.MySettings"), "Default")
-        Dim f As frmMain = Started()
+        Dim f As frmMain = Started(Of frmMain)()
         f.Location = New Point(123, 45)
         Raise(Find(Of Label)(f, "lblWed"), "MouseClick", Click(MouseButtons.Left))
         Assert.True(f.Visible)
@@ -161,14 +154,14 @@ Public Class CalendarTests
         Assert.True(f.IsDisposed)
         Settings.Save()
         Settings.Reload()
-        Using g As frmMain = Started()
+        Using g As frmMain = Started(Of frmMain)()
             Assert.Equal(New Point(123, 45), g.Location)
         End Using
     End Sub
 
     <Fact>
     Public Sub TimerRedrawsTheChosenMonthAndTurnsToTodaysWhenTheDateChanges()
-        Using f As frmMain = Started()
+        Using f As frmMain = Started(Of frmMain)()
             Dim lblMonth As Label = Find(Of Label)(f, "lblMonth")
             Dim Timer As Timer = Member(f, "tmrMain")
             Raise(lblMonth, "MouseClick", Click(MouseButtons.Left))

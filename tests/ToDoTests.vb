@@ -53,13 +53,6 @@ Public Class ToDoTests
         Return Row
     End Function
 
-    Private Shared Function Started() As frmMain
-        Dim f As New frmMain
-        f.Show()
-        Application.DoEvents()
-        Return f
-    End Function
-
     Private Shared Function Titles(f As frmMain, Grid As String) As String()
         Return Find(Of DataGridView)(f, Grid).Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(2).Value.ToString).ToArray()
     End Function
@@ -74,13 +67,10 @@ Public Class ToDoTests
         AddTask(Table, 4, "既存", Today.AddDays(30))
         Store(Table)
         Dim Message As String = Nothing
-        Using f As frmMain = Started()
+        Using f As frmMain = Started(Of frmMain)()
             Answering(Sub() DirectCast(Member(f, "mniNew"), ToolStripMenuItem).PerformClick(),
                       Sub(Edit) Find(Of Button)(Edit, "btnOK").PerformClick(),
-                      Sub(Box)
-                          Message = MessageText(Box)
-                          Box.Close()
-                      End Sub,
+                      Noting(Sub(Said) Message = Said),
                       Sub(Edit)
                           Find(Of TextBox)(Edit, "txtTitle").Text = "新しい用事"
                           Find(Of DateTimePicker)(Edit, "dtpToD").Checked = True
@@ -106,7 +96,7 @@ Public Class ToDoTests
         AddTask(Table, 6, "期限なし", Nothing)
         AddTask(Table, 7, "やり残し", Today.AddDays(-1))
         Store(Table)
-        Using f As frmMain = Started()
+        Using f As frmMain = Started(Of frmMain)()
             Assert.Equal({"今日のこと"}, Titles(f, "dgvToday"))
             Assert.Equal({"明日のこと"}, Titles(f, "dgvTomorrow"))
             Assert.Equal({"近日中のこと"}, Titles(f, "dgvSoon"))
@@ -126,11 +116,8 @@ Public Class ToDoTests
             If Broken Is Nothing Then File.Delete("Data/ToDo.xml") Else File.WriteAllText("Data/ToDo.xml", Broken)
             Dim Message As String = Nothing
             Dim f As frmMain = Nothing
-            Answering(Sub() f = Started(),
-                      Sub(Box)
-                          Message = MessageText(Box)
-                          Box.Close()
-                      End Sub)
+            Answering(Sub() f = Started(Of frmMain)(),
+                      Noting(Sub(Said) Message = Said))
             Application.DoEvents()
             Assert.StartsWith("データの読込が失敗しました", Message)
             Assert.True(f.IsDisposed)
@@ -145,7 +132,7 @@ Public Class ToDoTests
         AddTask(Table, 2, "そのまま", Today.AddDays(3))
         AddTask(Table, 3, "古い題名", Today.AddDays(3), Alarm:=4, AlarmFlag:=4)
         Store(Table)
-        Using f As frmMain = Started()
+        Using f As frmMain = Started(Of frmMain)()
             Dim Grid As DataGridView = Find(Of DataGridView)(f, "dgvAll")
             Dim Row As Integer = Array.IndexOf(Titles(f, "dgvAll"), "古い題名")
             Raise(Grid, "CellMouseDoubleClick", New DataGridViewCellMouseEventArgs(2, Row, 1, 1, Click(MouseButtons.Left)))
@@ -173,7 +160,7 @@ Public Class ToDoTests
         AddTask(Table, 1, "消す用事", Today)
         AddTask(Table, 2, "残る用事", Today)
         Store(Table)
-        Using f As frmMain = Started()
+        Using f As frmMain = Started(Of frmMain)()
             Dim Row As Integer = Array.IndexOf(Titles(f, "dgvToday"), "消す用事")
             Raise(Find(Of DataGridView)(f, "dgvToday"), "CellMouseDoubleClick", New DataGridViewCellMouseEventArgs(2, Row, 1, 1, Click(MouseButtons.Left)))
             Dim Message As String = Nothing
@@ -199,7 +186,7 @@ Public Class ToDoTests
         Task("File") = Path.GetFullPath("Data/ToDo.xml")
         Task("URL") = "https://example.com/"
         Store(Table)
-        Using f As frmMain = Started()
+        Using f As frmMain = Started(Of frmMain)()
             Tick(f)
             Dim Notice As frmAlarm = Application.OpenForms.OfType(Of frmAlarm).Single()
             Assert.Equal("開始日になりました", Find(Of Label)(Notice, "lblStatus").Text)
@@ -226,7 +213,7 @@ Public Class ToDoTests
         AddTask(Table, 3, "別の日", Today.AddDays(1), FromD:=Today.AddDays(-1), Alarm:=1 Or 4)
         AddTask(Table, 4, "発生済み", Today, Alarm:=4, AlarmFlag:=4)
         Store(Table)
-        Using f As frmMain = Started()
+        Using f As frmMain = Started(Of frmMain)()
             Tick(f)
             Dim Notice As frmAlarm = Application.OpenForms.OfType(Of frmAlarm).Single()
             Assert.Equal("開始時刻になりました", Find(Of Label)(Notice, "lblStatus").Text)
@@ -238,7 +225,7 @@ Public Class ToDoTests
 
     <Fact>
     Public Sub NextIdIsOneOnAnEmptyTableThenTheLargestPlusOne()
-        Using f As frmMain = Started()
+        Using f As frmMain = Started(Of frmMain)()
             Dim NextId As Reflection.MethodInfo = GetType(frmMain).GetMethod("GetNextID", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
             Assert.Equal(1, NextId.Invoke(f, Nothing))
             Dim Table As DataTable = Member(f, "ToDoData")
@@ -283,12 +270,8 @@ Public Class ToDoTests
                 Find(Of TextBox)(Edit, "txtTitle").Text = "題名"
                 Check.Value.Invoke(Edit)
                 Dim Message As String = ""
-                Dim CloseMessage As Action(Of Form) = Sub(Box)
-                                                          Message = MessageText(Box)
-                                                          Box.Close()
-                                                      End Sub
                 Answering(Sub() Find(Of Button)(Edit, "btnOK").PerformClick(),
-                          If(Check.Key = "", {}, {CloseMessage}))
+                          If(Check.Key = "", {}, {Noting(Sub(Said) Message = Said)}))
                 Assert.Equal(Check.Key, Message)
                 Assert.Equal(If(Check.Key = "", DialogResult.OK, DialogResult.None), Edit.DialogResult)
             End Using
@@ -307,7 +290,7 @@ Public Class ToDoTests
 
     <Fact>
     Public Sub FoldAndExpandTheWindow()
-        Using f As frmMain = Started()
+        Using f As frmMain = Started(Of frmMain)()
             Dim Stretch As Label = Find(Of Label)(f, "lblStretch")
             Dim Tip As ToolTip = Member(f, "tipMain")
             Raise(Stretch, "Click", EventArgs.Empty)
@@ -324,7 +307,7 @@ Public Class ToDoTests
     Public Sub DragQuitAndTheNextStartIsWhereItWas()
         Dim Settings As Configuration.ApplicationSettingsBase =
             Member(GetType(frmMain).Assembly.GetType("ToDo.My.MySettings"), "Default")
-        Dim f As frmMain = Started()
+        Dim f As frmMain = Started(Of frmMain)()
         Dim Handle As Label = Find(Of Label)(f, "lblDragHandle")
         Raise(Handle, "MouseDown", Click(MouseButtons.Left, 3, 4))
         Cursor.Position = New Point(600, 200)
@@ -336,7 +319,7 @@ Public Class ToDoTests
         Assert.True(f.IsDisposed)
         Settings.Save()
         Settings.Reload()
-        Using g As frmMain = Started()
+        Using g As frmMain = Started(Of frmMain)()
             Assert.Equal(Moved, g.Location)
         End Using
     End Sub
@@ -361,10 +344,7 @@ Public Class ToDoTests
     Private Shared Function Failure(Button As Control) As String()
         Dim Message As String = Nothing
         Dim Logged As String = LoggedBy(Sub() Answering(Sub() Raise(Button, "Click", EventArgs.Empty),
-                                                         Sub(Box)
-                                                             Message = MessageText(Box)
-                                                             Box.Close()
-                                                         End Sub))
+                                                         Noting(Sub(Said) Message = Said)))
         Return {Message, Logged}
     End Function
 
@@ -377,7 +357,7 @@ Public Class ToDoTests
         Task("File") = Path.GetFullPath("ToDo.chm")
         Task("URL") = "https://example.com/"
         Store(Table)
-        Using f As frmMain = Started()
+        Using f As frmMain = Started(Of frmMain)()
             Tick(f)
             Dim Notice As frmAlarm = Application.OpenForms.OfType(Of frmAlarm).Single()
             For Each Check In {({Find(Of Label)(f, "lblHelp"), "ヘルプファイルを開けませんでした"}),
@@ -398,7 +378,7 @@ Public Class ToDoTests
         Dim Table As DataTable = Stored()
         AddTask(Table, 1, "鳴る用事", Today, Alarm:=4).Item("AlarmFile") = Path.GetFullPath("ない音.wav")
         Store(Table)
-        Using f As frmMain = Started()
+        Using f As frmMain = Started(Of frmMain)()
             Assert.Equal("", LoggedBy(Sub() Tick(f)))
             Assert.Single(Application.OpenForms.OfType(Of frmAlarm))
         End Using

@@ -27,6 +27,13 @@ Module Ui
         Target.GetType().GetField(Name, Flags).SetValue(Target, Value)
     End Sub
 
+    Function Started(Of T As {Form, New})() As T
+        Dim f As New T
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
     Function Find(Of T As Control)(Parent As Control, Name As String) As T
         Return DirectCast(Parent.Controls.Find(Name, True)(0), T)
     End Function
@@ -78,5 +85,13 @@ Module Ui
     ''' <summary>The text of a message box, as Mono's MessageBox keeps it.</summary>
     Function MessageText(Box As Form) As String
         Return CStr(Member(Box, "msgbox_text"))
+    End Function
+
+    ''' <summary>An answer that hands a message box's text to Keep and closes the box.</summary>
+    Function Noting(Keep As Action(Of String)) As Action(Of Form)
+        Return Sub(Box)
+                   Keep(MessageText(Box))
+                   Box.Close()
+               End Sub
     End Function
 End Module
