@@ -131,14 +131,11 @@ Public Class CalendarTests
     Public Sub DragByTheHandleMovesTheWindowUntilRelease()
         Using f As frmMain = Started(Of frmMain)()
             Dim Handle As Label = Find(Of Label)(f, "lblDragHandle")
-            Raise(Handle, "MouseDown", Click(MouseButtons.Left, 5, 6))
-            Cursor.Position = New Point(400, 300)
-            Raise(Handle, "MouseMove", Click(MouseButtons.None))
-            Assert.Equal(New Point(400 - 5 - Handle.Left, 300 - 6 - Handle.Top), f.Location)
-            Raise(Handle, "MouseUp", Click(MouseButtons.Left))
+            Dim Moved As Point = DragTo(Handle, New Point(400, 300))
+            Assert.Equal(Moved, f.Location)
             Cursor.Position = New Point(500, 400)
             Raise(Handle, "MouseMove", Click(MouseButtons.None))
-            Assert.Equal(New Point(400 - 5 - Handle.Left, 300 - 6 - Handle.Top), f.Location)
+            Assert.Equal(Moved, f.Location)
         End Using
     End Sub
 

@@ -308,12 +308,7 @@ Public Class ToDoTests
         Dim Settings As Configuration.ApplicationSettingsBase =
             Member(GetType(frmMain).Assembly.GetType("ToDo.My.MySettings"), "Default")
         Dim f As frmMain = Started(Of frmMain)()
-        Dim Handle As Label = Find(Of Label)(f, "lblDragHandle")
-        Raise(Handle, "MouseDown", Click(MouseButtons.Left, 3, 4))
-        Cursor.Position = New Point(600, 200)
-        Raise(Handle, "MouseMove", Click(MouseButtons.None))
-        Raise(Handle, "MouseUp", Click(MouseButtons.Left))
-        Dim Moved As New Point(600 - 3 - Handle.Left, 200 - 4 - Handle.Top)
+        Dim Moved As Point = DragTo(Find(Of Label)(f, "lblDragHandle"), New Point(600, 200))
         Assert.Equal(Moved, f.Location)
         DirectCast(Member(f, "mniQuit"), ToolStripMenuItem).PerformClick()
         Assert.True(f.IsDisposed)

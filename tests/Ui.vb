@@ -38,6 +38,18 @@ Module Ui
         Return DirectCast(Parent.Controls.Find(Name, True)(0), T)
     End Function
 
+    ''' <summary>
+    ''' Grabs Handle at (5, 6), moves the pointer to ScreenPoint and lets go; returns where the
+    ''' form's corner belongs, under the grab point.
+    ''' </summary>
+    Function DragTo(Handle As Label, ScreenPoint As Point) As Point
+        Raise(Handle, "MouseDown", Click(MouseButtons.Left, 5, 6))
+        Cursor.Position = ScreenPoint
+        Raise(Handle, "MouseMove", Click(MouseButtons.None))
+        Raise(Handle, "MouseUp", Click(MouseButtons.Left))
+        Return New Point(ScreenPoint.X - 5 - Handle.Left, ScreenPoint.Y - 6 - Handle.Top)
+    End Function
+
     Function Click(Button As MouseButtons, Optional X As Integer = 1, Optional Y As Integer = 1) As MouseEventArgs
         Return New MouseEventArgs(Button, 1, X, Y, 0)
     End Function
