@@ -61,6 +61,26 @@ Public Class CalendarTests
     End Sub
 
     <Fact>
+    Public Sub TodayKeepsNoHolidayTooltipFromTheMonthShownBefore()
+        ' Every day of the months either side is a holiday, so one of them has a day in today's cell.
+        Dim Rows As New List(Of String)
+        For Each Side As Date In {Today.AddMonths(-1), Today.AddMonths(1)}
+            For Day As Integer = 1 To Date.DaysInMonth(Side.Year, Side.Month)
+                Rows.Add(Side.Year & "," & Side.Month & "," & Day & ",隣の月")
+            Next
+        Next
+        WriteHolidays(Rows.ToArray())
+        Using f As frmMain = Started(Of frmMain)()
+            Dim Tip As ToolTip = Member(f, "tipMain")
+            For Each There As MouseButtons In {MouseButtons.Right, MouseButtons.Left}
+                Raise(Find(Of Label)(f, "lblMonth"), "MouseClick", Click(There))
+                Raise(Find(Of Label)(f, "lblMonth"), "MouseClick", Click(If(There = MouseButtons.Left, MouseButtons.Right, MouseButtons.Left)))
+                Assert.Equal(String.Empty, Tip.GetToolTip(DayLabel(f, Today.Day)))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub YearLabelLeftClickIsNextYearRightClickPrevious()
         Using f As frmMain = Started(Of frmMain)()
             Dim lblYear As Label = Find(Of Label)(f, "lblYear")

@@ -191,6 +191,7 @@ Public Class ToDoTests
             Dim Notice As frmAlarm = Application.OpenForms.OfType(Of frmAlarm).Single()
             Assert.Equal("開始日になりました", Find(Of Label)(Notice, "lblStatus").Text)
             Assert.Equal("一日の用事", Find(Of Label)(Notice, "lblTitle").Text)
+            Assert.True(Drawn(Find(Of Label)(Notice, "lblTitle")), "the title is not drawn")
             Assert.Equal("一日の用事の説明", Find(Of TextBox)(Notice, "txtDescription").Text)
             Assert.True(Find(Of Button)(Notice, "btnOpenFile").Enabled)
             Assert.True(Find(Of Button)(Notice, "btnOpenURL").Enabled)
@@ -201,6 +202,21 @@ Public Class ToDoTests
             Assert.Empty(Application.OpenForms.OfType(Of frmAlarm))
         End Using
     End Sub
+
+    ''' <summary>Whether a dark pixel of Shown's text reaches the screen within two seconds.</summary>
+    Private Shared Function Drawn(Shown As Control) As Boolean
+        Using Shot As New Bitmap(Shown.Width, Shown.Height), Screen As Graphics = Graphics.FromImage(Shot)
+            For Wait As Integer = 1 To 40
+                Application.DoEvents()
+                Threading.Thread.Sleep(50)
+                Screen.CopyFromScreen(Shown.PointToScreen(Point.Empty), Point.Empty, Shot.Size)
+                For i As Integer = 0 To Shot.Width * Shot.Height - 1
+                    If Shot.GetPixel(i Mod Shot.Width, i \ Shot.Width).GetBrightness() < 0.5 Then Return True
+                Next
+            Next
+        End Using
+        Return False
+    End Function
 
     <Fact>
     Public Sub AlarmsFireOnTheirOwnDayOrMinuteOnly()
@@ -329,6 +345,7 @@ Public Class ToDoTests
         Dim Before As Long = If(File.Exists(LogFile), New FileInfo(LogFile).Length, 0)
         Body()
         Log.DefaultFileLogWriter.Flush()
+        If Not File.Exists(LogFile) Then Return ""
         Using Stream As New FileStream(LogFile, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
             Stream.Seek(Before, SeekOrigin.Begin)
             Return New StreamReader(Stream).ReadToEnd()

@@ -182,13 +182,13 @@ Public Class frmMain
                     tipMain.SetToolTip(lblDay, String.Empty)
                 Else
                     lblDay.Text = DayNum.ToString
+                    ' This clears a tooltip left from the month shown before.
+                    tipMain.SetToolTip(lblDay, String.Empty)
                     If (intYear = Year(Today) AndAlso intMonth = Month(Today) AndAlso DayNum = DateAndTime.Day(Today)) Then
                         lblDay.BackColor = Color.Navy
                         lblDay.ForeColor = Color.White
                     Else
                         lblDay.BackColor = Color.Transparent
-                        ' This clears a tooltip left from the month shown before.
-                        tipMain.SetToolTip(lblDay, String.Empty)
                         ' The holiday check runs before the weekday colours, so a holiday on
                         ' Saturday shows red.
                         If (HolidayList.Keys.Contains(DayNum)) Then

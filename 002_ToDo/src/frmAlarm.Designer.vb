@@ -80,7 +80,7 @@ Partial Class frmAlarm
         Me.lblTitle.Location = New System.Drawing.Point(10, 40)
         Me.lblTitle.Name = "lblTitle"
         Me.lblTitle.Padding = New System.Windows.Forms.Padding(3)
-        Me.lblTitle.Size = New System.Drawing.Size(350, 20)
+        Me.lblTitle.Size = New System.Drawing.Size(350, 23)
         Me.lblTitle.TabIndex = 5
         Me.lblTitle.Text = "タイトル"
         Me.lblTitle.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
