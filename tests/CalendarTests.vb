@@ -109,11 +109,12 @@ Public Class CalendarTests
 
     <Fact>
     Public Sub HolidaysAreReadUpToABadRowAndAMissingFileLeavesTheCalendar()
-        WriteHolidays("0,1,1,元日", "x,1,2,壊れた行", "0,1,3,読まれない日")
+        ' A day listed for every year and again for the January shown shows the later row's name.
+        WriteHolidays("0,1,1,元日", If(Today.Month = 1, Today.Year, Today.Year + 1) & ",1,1,今年の元日", "x,1,2,壊れた行", "0,1,3,読まれない日")
         Using f As frmMain = Started(Of frmMain)()
             ShowMonth(f, 1)
             Dim Tip As ToolTip = Member(f, "tipMain")
-            Assert.Equal("元日", Tip.GetToolTip(DayLabel(f, 1)))
+            Assert.Equal("今年の元日", Tip.GetToolTip(DayLabel(f, 1)))
             Assert.Equal(String.Empty, Tip.GetToolTip(DayLabel(f, 3)))
         End Using
         File.Delete(CsvPath)
@@ -124,13 +125,13 @@ Public Class CalendarTests
     End Sub
 
     <Fact>
-    Public Sub ShippedHolidaysHoldEveryYearAndDatedRowsWithoutADayTwice()
+    Public Sub ShippedHolidaysHoldEveryYearAndDatedRows()
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Holidays.csv"), CsvPath, True)
         Using f As frmMain = Started(Of frmMain)()
             Assert.Equal(File.ReadAllLines(CsvPath).Length, DirectCast(Member(f, "tblHoliday"), DataTable).Rows.Count)
             Dim Tip As ToolTip = Member(f, "tipMain")
             Dim lblYear As Label = Find(Of Label)(f, "lblYear")
-            ' Every month of 2026 and 2027 draws; GetHolidays throws on a day listed twice.
+            ' Every month of 2026 and 2027 draws.
             Do Until lblYear.Text = "2026年" AndAlso Find(Of Label)(f, "lblMonth").Text = "1月"
                 Raise(Find(Of Label)(f, "lblMonth"), "MouseClick", Click(If(Val(lblYear.Text) < 2026, MouseButtons.Left, MouseButtons.Right)))
             Loop

@@ -96,18 +96,27 @@ Public Class ToDoTests
         AddTask(Table, 6, "期限なし", Nothing)
         AddTask(Table, 7, "やり残し", Today.AddDays(-1))
         Store(Table)
-        Using f As frmMain = Started(Of frmMain)()
-            Assert.Equal({"今日のこと"}, Titles(f, "dgvToday"))
-            Assert.Equal({"明日のこと"}, Titles(f, "dgvTomorrow"))
-            Assert.Equal({"近日中のこと"}, Titles(f, "dgvSoon"))
-            Assert.Equal({"期限なし", "将来のこと"}, Titles(f, "dgvSomeday"))
-            Assert.Equal({"やり残し"}, Titles(f, "dgvLeft"))
-            Assert.Equal(7, Titles(f, "dgvAll").Length)
-            Assert.Equal(ColorTranslator.FromHtml("#FF8080"), Find(Of DataGridView)(f, "dgvToday").Rows(0).DefaultCellStyle.BackColor)
-            Assert.Equal(Color.White, Find(Of DataGridView)(f, "dgvLeft").Rows(0).DefaultCellStyle.BackColor)
-            Tick(f)
-            Assert.Equal(Now.ToString("yyyy/MM/dd HH:mm"), Find(Of Label)(f, "lblNow").Text)
-        End Using
+        Dim Culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            ' A culture that puts the day first and has its own date separator shows the same tabs.
+            For Each Shown As Globalization.CultureInfo In {Culture, New Globalization.CultureInfo("de-DE")}
+                Threading.Thread.CurrentThread.CurrentCulture = Shown
+                Using f As frmMain = Started(Of frmMain)()
+                    Assert.Equal({"今日のこと"}, Titles(f, "dgvToday"))
+                    Assert.Equal({"明日のこと"}, Titles(f, "dgvTomorrow"))
+                    Assert.Equal({"近日中のこと"}, Titles(f, "dgvSoon"))
+                    Assert.Equal({"期限なし", "将来のこと"}, Titles(f, "dgvSomeday"))
+                    Assert.Equal({"やり残し"}, Titles(f, "dgvLeft"))
+                    Assert.Equal(7, Titles(f, "dgvAll").Length)
+                    Assert.Equal(ColorTranslator.FromHtml("#FF8080"), Find(Of DataGridView)(f, "dgvToday").Rows(0).DefaultCellStyle.BackColor)
+                    Assert.Equal(Color.White, Find(Of DataGridView)(f, "dgvLeft").Rows(0).DefaultCellStyle.BackColor)
+                    Tick(f)
+                    Assert.Equal(Now.ToString("yyyy/MM/dd HH:mm"), Find(Of Label)(f, "lblNow").Text)
+                End Using
+            Next
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Culture
+        End Try
     End Sub
 
     <Fact>

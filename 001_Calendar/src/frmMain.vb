@@ -140,8 +140,8 @@ Public Class frmMain
 
         For Each dr In tblTemp.Rows
             day = Integer.Parse(dr("Day").ToString)
-            ' If the CSV lists the same day twice for this month, Add throws.
-            HolidayNameList.Add(day, dr("Name").ToString)
+            ' If the CSV lists the same day twice for this month, the later row's name is kept.
+            HolidayNameList.Item(day) = dr("Name").ToString
         Next
 
         Return HolidayNameList

@@ -310,7 +310,7 @@ Public Class frmEdit
                     Date.Compare(DateUtil.SetNullDate(dtpFromT.Value), DateUtil.SetNullDate(dtpToT.Value)) > 0 Then
                 MyBooleanValue = False
                 MsgText = "開始時刻は終了時刻以後には設定できません"
-                FocusCtrl = dtpFromD
+                FocusCtrl = dtpFromT
                 GoTo NextStep
             End If
             If chkAlarmFromD.Checked AndAlso Not dtpFromD.Checked Then

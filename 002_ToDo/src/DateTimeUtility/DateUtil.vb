@@ -52,21 +52,23 @@ Public Class DateUtil
 
     Public Shared Function SetNullTime(Value As Date) As Date
         ' Drops the time of day: 14:37:25 on any day becomes midnight of that day.
-        Return CDate("#" & Value.ToString("M/d/yyyy 00:00:00") & "#")
+        Return New Date(Value.Year, Value.Month, Value.Day)
     End Function
 
     Public Shared Function SetNullDate(Value As Date) As Date
         ' Keeps hours and minutes on 01/01/0001: 14:37:25 becomes 14:37:00.
-        Return CDate("#01/01/0001 " & Value.ToString("HH:mm") & ":00#")
+        Return New Date(1, 1, 1, Value.Hour, Value.Minute, 0)
     End Function
 
     Public Shared Function JoinDateTime(dDate As Date, dTime As Date) As Date
         ' Seconds of dTime are always dropped; 14:37:25 joins as 14:37:00.
-        Return CDate("#" & dDate.ToString("M/d/yyyy") & " " & dTime.ToString("HH:mm") & ":00#")
+        Return New Date(dDate.Year, dDate.Month, dDate.Day, dTime.Hour, dTime.Minute, 0)
     End Function
 
     Public Shared Function DateStr(Value As Date) As String
-        Return "#" & Value.ToString("M/d/yyyy") & "#"
+        ' The short date of the current culture, which the RowFilter reads back with the data's
+        ' locale (UseCurrentLocale).
+        Return "#" & Value.ToString("d") & "#"
     End Function
 End Class
 End Namespace
