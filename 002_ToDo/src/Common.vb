@@ -11,15 +11,5 @@ Module Common
     Friend Const CN_ToD As Integer = 4
     Friend Const CN_ToT As Integer = 8
 
-    ''' <summary>
-    ''' The alarm bits of the Alarm and AlarmFlag columns, under frmMain.CheckAlarm's names.
-    ''' </summary>
-    Friend Enum AlarmIndex As Integer
-        Alarm_1_Adv = CN_FromD
-        Alarm_2_DT = CN_FromT
-        Alarm_4_Adv = CN_ToD
-        Alarm_8_DT = CN_ToT
-    End Enum
-
     Friend clsLog As New Logging.Log
 End Module

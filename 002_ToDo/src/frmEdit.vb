@@ -253,11 +253,11 @@ Public Class frmEdit
                 ' Alarm is a bit set: 1 start date, 2 start time, 4 end date, 8 end time. For
                 ' example, 9 means start date and end time. Integer.Parse throws on empty or
                 ' non-numeric text.
-                Dim AlarmFlag As Integer = Integer.Parse(PRP_RowData("Alarm").ToString)
-                chkAlarmFromD.Checked = (AlarmFlag And 1) = 1
-                chkAlarmFromT.Checked = (AlarmFlag And 2) = 2
-                chkAlarmToD.Checked = (AlarmFlag And 4) = 4
-                chkAlarmToT.Checked = (AlarmFlag And 8) = 8
+                Dim Alarm As Integer = Integer.Parse(PRP_RowData("Alarm").ToString)
+                chkAlarmFromD.Checked = (Alarm And CN_FromD) = CN_FromD
+                chkAlarmFromT.Checked = (Alarm And CN_FromT) = CN_FromT
+                chkAlarmToD.Checked = (Alarm And CN_ToD) = CN_ToD
+                chkAlarmToT.Checked = (Alarm And CN_ToT) = CN_ToT
                 txtAlarmFile.Text = PRP_RowData("AlarmFile").ToString
                 chkResetAlarm.Checked = False
                 chkResetAlarm.Enabled = True
@@ -403,10 +403,10 @@ NextStep:
         PRP_RowData("File") = txtFileName.Text
         PRP_RowData("URL") = txtURL.Text
         ' This is the inverse of the decoding in SetValues. It uses the same bits 1, 2, 4 and 8.
-        PRP_RowData("Alarm") = If(chkAlarmFromD.Checked, 1, 0) Or
-                                If(chkAlarmFromT.Checked, 2, 0) Or
-                                If(chkAlarmToD.Checked, 4, 0) Or
-                                If(chkAlarmToT.Checked, 8, 0)
+        PRP_RowData("Alarm") = If(chkAlarmFromD.Checked, CN_FromD, 0) Or
+                                If(chkAlarmFromT.Checked, CN_FromT, 0) Or
+                                If(chkAlarmToD.Checked, CN_ToD, 0) Or
+                                If(chkAlarmToT.Checked, CN_ToT, 0)
         PRP_RowData("AlarmFile") = txtAlarmFile.Text
         ' A new task always starts with AlarmFlag 0. An edited task keeps its AlarmFlag unless
         ' re-arming is ticked.

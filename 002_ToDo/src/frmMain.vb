@@ -404,38 +404,38 @@ Public Class frmMain
             ' is saved so fired alarms are not repeated after a restart.
             Alarm = Integer.Parse(row("Alarm").ToString)
             AFlag = Integer.Parse(row("AlarmFlag").ToString)
-            'Alarm_1_Adv	開始日n日前
-            If (Alarm And AlarmIndex.Alarm_1_Adv) = AlarmIndex.Alarm_1_Adv AndAlso _
-                (AFlag And AlarmIndex.Alarm_1_Adv) <> AlarmIndex.Alarm_1_Adv AndAlso _
+            '開始日
+            If (Alarm And CN_FromD) = CN_FromD AndAlso _
+                (AFlag And CN_FromD) <> CN_FromD AndAlso _
                 DateUtil.DateEqual(row("FromD"), Today()) Then
-                Call ShowAlarm(AlarmIndex.Alarm_1_Adv, row)
+                Call ShowAlarm(CN_FromD, row)
                 ' The fired bit is ORed into the row's current AlarmFlag, so bits fired earlier in
                 ' this tick are kept.
-                row("AlarmFlag") = row("AlarmFlag") Or AlarmIndex.Alarm_1_Adv
+                row("AlarmFlag") = row("AlarmFlag") Or CN_FromD
                 Flag = True
             End If
-            'Alarm_2_DT	開始日時
-            If (Alarm And AlarmIndex.Alarm_2_DT) = AlarmIndex.Alarm_2_DT AndAlso _
-                (AFlag And AlarmIndex.Alarm_2_DT) <> AlarmIndex.Alarm_2_DT AndAlso _
+            '開始日時
+            If (Alarm And CN_FromT) = CN_FromT AndAlso _
+                (AFlag And CN_FromT) <> CN_FromT AndAlso _
                  DateUtil.DTEqual(row("FromD"), row("FromT"), Now()) Then
-                Call ShowAlarm(AlarmIndex.Alarm_2_DT, row)
-                row("AlarmFlag") = row("AlarmFlag") Or AlarmIndex.Alarm_2_DT
+                Call ShowAlarm(CN_FromT, row)
+                row("AlarmFlag") = row("AlarmFlag") Or CN_FromT
                 Flag = True
             End If
-            'Alarm_4_Adv 終了日n日前
-            If (Alarm And AlarmIndex.Alarm_4_Adv) = AlarmIndex.Alarm_4_Adv AndAlso _
-                (AFlag And AlarmIndex.Alarm_4_Adv) <> AlarmIndex.Alarm_4_Adv AndAlso _
+            '終了日
+            If (Alarm And CN_ToD) = CN_ToD AndAlso _
+                (AFlag And CN_ToD) <> CN_ToD AndAlso _
                 DateUtil.DateEqual(row("ToD"), Today()) Then
-                Call ShowAlarm(AlarmIndex.Alarm_4_Adv, row)
-                row("AlarmFlag") = row("AlarmFlag") Or AlarmIndex.Alarm_4_Adv
+                Call ShowAlarm(CN_ToD, row)
+                row("AlarmFlag") = row("AlarmFlag") Or CN_ToD
                 Flag = True
             End If
-            'Alarm_8_DT    終了日時
-            If (Alarm And AlarmIndex.Alarm_8_DT) = AlarmIndex.Alarm_8_DT AndAlso _
-                (AFlag And AlarmIndex.Alarm_8_DT) <> AlarmIndex.Alarm_8_DT AndAlso _
+            '終了日時
+            If (Alarm And CN_ToT) = CN_ToT AndAlso _
+                (AFlag And CN_ToT) <> CN_ToT AndAlso _
                 DateUtil.DTEqual(row("ToD"), row("ToT"), Now()) Then
-                Call ShowAlarm(AlarmIndex.Alarm_8_DT, row)
-                row("AlarmFlag") = row("AlarmFlag") Or AlarmIndex.Alarm_8_DT
+                Call ShowAlarm(CN_ToT, row)
+                row("AlarmFlag") = row("AlarmFlag") Or CN_ToT
                 Flag = True
             End If
         Next
