@@ -369,7 +369,7 @@ NextStep:
         ' Loading the table gives the new row the stored columns. NewRow creates a detached row,
         ' so the caller must add it to a table to keep it.
         If PRP_EditMode = EditMode.CreateNew Then
-            Using MyDb As New XmlDb("Data", "ToDo.xml", System.Text.Encoding.UTF8)
+            Using MyDb As New XmlDb(CN_Path, CN_File, System.Text.Encoding.UTF8)
                 Dim MyTable As DataTable = New DataTable("ToDo")
                 MyDb.SelectAll(MyTable, "", "", Nothing)
                 PRP_RowData = MyTable.NewRow()

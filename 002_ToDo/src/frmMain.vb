@@ -220,7 +220,7 @@ Public Class frmMain
                 TrData.Add(col.ColumnName, frmEdit.RowData(col.ColumnName))
             Next
             'ファイル更新
-            Using MyXmlDb As New XmlDb("Data", "ToDo.xml", System.Text.Encoding.UTF8)
+            Using MyXmlDb As New XmlDb(CN_Path, CN_File, System.Text.Encoding.UTF8)
                 MyXmlDb.UpdateRow(TrData, {"ID"}, "", "", Nothing)
             End Using
             'データの再読込！
@@ -279,7 +279,7 @@ Public Class frmMain
     ''' </summary>
     Private Sub ReadData()
         'ファイルの読込
-        Using MyXmlDb As New XmlDb("Data", "ToDo.xml", System.Text.Encoding.UTF8)
+        Using MyXmlDb As New XmlDb(CN_Path, CN_File, System.Text.Encoding.UTF8)
             'データの読込
             If Not MyXmlDb.SelectAll(ToDoData, "", "", Nothing) Then
                 MsgBox("データの読込が失敗しました" & vbCrLf & MyXmlDb.Exception.Message, MsgBoxStyle.Exclamation)
@@ -294,7 +294,7 @@ Public Class frmMain
     ''' データの保存
     ''' </summary>
     Private Sub SaveData()
-        Using MyXmlDb As New XmlDb("Data", "ToDo.xml", System.Text.Encoding.UTF8)
+        Using MyXmlDb As New XmlDb(CN_Path, CN_File, System.Text.Encoding.UTF8)
             'データの書込
             If Not MyXmlDb.SaveAll(ToDoData, "", "", Nothing) Then
                 MsgBox("データの書込が失敗しました" & vbCrLf & MyXmlDb.Exception.Message, MsgBoxStyle.Exclamation)
@@ -515,7 +515,7 @@ Public Class frmMain
         RC("AlarmFlag") = 0
         dt.Rows.Add(RC)
 
-        Using MyXmlDb As New XmlDb("Data", "ToDo.xml", System.Text.Encoding.UTF8)
+        Using MyXmlDb As New XmlDb(CN_Path, CN_File, System.Text.Encoding.UTF8)
             MyXmlDb.SaveAll(dt, "", "", Nothing)
         End Using
 
