@@ -75,18 +75,18 @@ Public Class frmAlarm
     End Sub
 
     Private Sub btnOpen_Click(sender As Object, e As EventArgs) Handles btnOpenFile.Click, btnOpenURL.Click
-        Dim titStr As String = String.Empty
+        Dim colStr As String = String.Empty
         Dim tgtStr As String = String.Empty
 
         ' The sender picks the column to open; tgtStr only names it in the error message.
         If sender.Equals(btnOpenFile) Then
-            titStr = "File" : tgtStr = "ファイル"
+            colStr = "File" : tgtStr = "ファイル"
         Else
-            titStr = "URL" : tgtStr = "URL"
+            colStr = "URL" : tgtStr = "URL"
         End If
 
         Try
-            Process.Start(PRP_Row(titStr).ToString)
+            Process.Start(PRP_Row(colStr).ToString)
         Catch ex As Exception
             MsgBox(tgtStr & "を開くことができませんでした" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
             clsLog.WriteException(ex, TraceEventType.Error, Now.ToString)

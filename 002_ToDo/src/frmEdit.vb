@@ -271,26 +271,26 @@ Public Class frmEdit
     ''' <remarks></remarks>
     Private Function DataCheck() As Boolean
         Dim MsgText As String
-        Dim MyBooleanValue As Boolean = True
+        Dim IsValid As Boolean = True
         MsgText = String.Empty
         Dim FocusCtrl As Control = Nothing
         Try
             ' Checks run in order. The first failure sets the message and focus target and jumps
             ' to NextStep, so only one error is reported.
             If txtTitle.Text.Trim.Equals(String.Empty) Then
-                MyBooleanValue = False
+                IsValid = False
                 MsgText = "タイトル（必須）が未入力です"
                 FocusCtrl = txtTitle
                 GoTo NextStep
             End If
             If Not dtpFromD.Checked AndAlso dtpFromT.Checked Then
-                MyBooleanValue = False
+                IsValid = False
                 MsgText = "開始日が未指定の場合は開始時刻は設定できません"
                 FocusCtrl = dtpFromT
                 GoTo NextStep
             End If
             If Not dtpToD.Checked AndAlso dtpToT.Checked Then
-                MyBooleanValue = False
+                IsValid = False
                 MsgText = "終了日が未指定の場合は終了時刻は設定できません"
                 FocusCtrl = dtpToT
                 GoTo NextStep
@@ -298,7 +298,7 @@ Public Class frmEdit
             ' Dates are compared with the time part cleared, so equal start and end dates pass.
             If dtpFromD.Checked AndAlso dtpToD.Checked AndAlso
                     Date.Compare(DateUtil.SetNullTime(dtpFromD.Value), DateUtil.SetNullTime(dtpToD.Value)) > 0 Then
-                MyBooleanValue = False
+                IsValid = False
                 MsgText = "開始日は終了日以後には設定できません"
                 FocusCtrl = dtpFromD
                 GoTo NextStep
@@ -308,31 +308,31 @@ Public Class frmEdit
             If dtpFromT.Checked AndAlso dtpToT.Checked AndAlso
                 DateUtil.DateEqual(dtpFromD.Value, dtpToD.Value) AndAlso
                     Date.Compare(DateUtil.SetNullDate(dtpFromT.Value), DateUtil.SetNullDate(dtpToT.Value)) > 0 Then
-                MyBooleanValue = False
+                IsValid = False
                 MsgText = "開始時刻は終了時刻以後には設定できません"
                 FocusCtrl = dtpFromT
                 GoTo NextStep
             End If
             If chkAlarmFromD.Checked AndAlso Not dtpFromD.Checked Then
-                    MyBooleanValue = False
+                IsValid = False
                 MsgText = "開始日が未指定なのでアラームを設定できません"
                 FocusCtrl = chkAlarmFromD
                 GoTo NextStep
             End If
             If chkAlarmFromT.Checked AndAlso Not dtpFromT.Checked Then
-                    MyBooleanValue = False
+                IsValid = False
                 MsgText = "開始時刻が未指定なのでアラームを設定できません"
                 FocusCtrl = chkAlarmFromT
                 GoTo NextStep
             End If
             If chkAlarmToD.Checked AndAlso Not dtpToD.Checked Then
-                    MyBooleanValue = False
+                IsValid = False
                 MsgText = "終了日が未指定なのでアラームを設定できません"
                 FocusCtrl = chkAlarmToD
                 GoTo NextStep
             End If
             If chkAlarmToT.Checked AndAlso Not dtpToT.Checked Then
-                    MyBooleanValue = False
+                IsValid = False
                 MsgText = "終了時刻が未指定なのでアラームを設定できません"
                 FocusCtrl = chkAlarmToT
                 GoTo NextStep
@@ -340,7 +340,7 @@ Public Class frmEdit
             If Not txtURL.Text.Trim.Equals(String.Empty) AndAlso
                     Not txtURL.Text.StartsWith("http://", StringComparison.Ordinal) AndAlso
                     Not txtURL.Text.StartsWith("https://", StringComparison.Ordinal) Then
-                    MyBooleanValue = False
+                IsValid = False
                 MsgText = "URLにはhttp://～またはhttps://～以外は設定できません"
                 FocusCtrl = txtURL
                 GoTo NextStep
@@ -350,13 +350,13 @@ NextStep:
 
         End Try
 
-        ' FocusCtrl is set on every path that clears MyBooleanValue.
-        If Not MyBooleanValue Then
+        ' FocusCtrl is set on every path that clears IsValid.
+        If Not IsValid Then
             MsgBox(MsgText, MsgBoxStyle.Exclamation, "チェックエラー")
             FocusCtrl.Focus()
         End If
 
-        Return MyBooleanValue
+        Return IsValid
 
     End Function
 
