@@ -9,7 +9,7 @@ Public Class frmMain
     ''' </summary>
     Private Const CN_OpHeight As Integer = 275
     ''' <summary>
-    ''' 275 matches the designer's client height.
+    ''' 30 leaves only the title row; 275 above matches the designer's client height.
     ''' </summary>
     Private Const CN_ClHeight As Integer = 30
 
