@@ -118,7 +118,7 @@ Public Class frmMain
                     newRow("Year") = Integer.Parse(Line(0))
                     newRow("Month") = Integer.Parse(Line(1))
                     newRow("Day") = Integer.Parse(Line(2))
-                    newRow("Name") = CStr(Line(3))
+                    newRow("Name") = Line(3)
                     tblHoliday.Rows.Add(newRow)
                 End While
             End Using
@@ -128,7 +128,6 @@ Public Class frmMain
     End Sub
 
     Private Function GetHolidays(Year As Integer, Month As Integer) As Dictionary(Of Integer, String)
-        Dim HolidayList As New List(Of Integer)
         Dim HolidayNameList As New Dictionary(Of Integer, String)
 
         ' Year=0 rows match every year, so fixed-date holidays need only one CSV row.
